@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox87 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox86 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents unlockingpanel As System.Windows.Forms.Panel
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox88 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents debugchance As System.Windows.Forms.TextBox
+    Friend WithEvents debugbutton As System.Windows.Forms.Button
+    Friend WithEvents cheevotimer As System.Windows.Forms.Timer
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents cheevoboxtimer As System.Windows.Forms.Timer
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents ranklabel As System.Windows.Forms.Label
+    Friend WithEvents ranktitle As System.Windows.Forms.Label
+    Friend WithEvents xptimer As System.Windows.Forms.Timer
+    Friend WithEvents rankicon As System.Windows.Forms.PictureBox
+    Friend WithEvents paychecktimer As System.Windows.Forms.Timer
+    Friend WithEvents authorizepanel As System.Windows.Forms.Panel
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents authorize As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents second As System.Windows.Forms.Label
+    Friend WithEvents minute As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar3 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox82 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox90 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox89 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Panel38 As System.Windows.Forms.Panel
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox95 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Panel37 As System.Windows.Forms.Panel
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox94 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox93 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox92 As System.Windows.Forms.PictureBox
+
+End Class
