@@ -124,7 +124,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox96_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox96_Click(sender As Object, e As EventArgs) Handles PictureBox96.Click
         buttonclicksound()
         If My.Settings.shadowkey <= 0 Then
             MsgBox("Insufficient keys!", MsgBoxStyle.Critical, "GO Case Simulator")
@@ -206,7 +206,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox91_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox91_Click(sender As Object, e As EventArgs) Handles PictureBox91.Click
         buttonclicksound()
         If My.Settings.packagedust2 <= 0 Then
             MsgBox("Insufficient cases!", MsgBoxStyle.Critical, "GO Case Simulator")
@@ -378,7 +378,7 @@ Partial Public Class Form1
         ToolTip1.ToolTipTitle = "Container Series #76"
     End Sub
 
-    Private Sub PictureBox91_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox91_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox91.MouseEnter
         ToolTip1.ToolTipTitle = "Container Series #73"
     End Sub
 
@@ -399,7 +399,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Timer3_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         ' Progress is stored before the increment, so the saved value trails the bar by one tick.
         My.Settings.dropprogress = ProgressBar4.Value
         ' packagedroptime has no declared type, so this comparison is late-bound. It must not
@@ -413,7 +413,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
 
         ' Next's upper bound is exclusive, so randomitem runs from 1 to 2000 and each unit of 1 is
         ' a 1-in-2000 share.

@@ -50,7 +50,7 @@ Partial Public Class Form1
         ' does.
         zzzcasemarketname = WebUtility.HtmlEncode(zzzcasename)
         Try
-            req = WebRequest.Create("https://steamcommunity.com/market/priceoverview/?currency=1&appid=730&market_hash_name=" + zzzcasemarketname)
+            req = WebRequest.Create(My.Settings.marketaddress + "/market/priceoverview/?currency=1&appid=730&market_hash_name=" + zzzcasemarketname)
             response = req.GetResponse()
             Dim sr As New StreamReader(response.GetResponseStream())
             Dim responseData As JObject = Nothing
@@ -201,6 +201,7 @@ Partial Public Class Form1
         getcaseprices()
         pricepackage7 = zzzcasefinalprice
         Dialog1.ProgressBar1.Value += 1
+        Dialog1.Close()
     End Sub
 
     ''' <summary>

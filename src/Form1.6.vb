@@ -389,4 +389,79 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Plays the drop sound of the item just won, adds its XP and counts its grade for the
+    ''' achievements. The grade is read from theloot against the bands that the container routine
+    ''' set: each grade runs up to its _max field, and the container's top grade takes the rest.
+    ''' </summary>
+    Public Sub lootsound()
+        ' addloot has already cleared the roll, so the won item is read back from the newest
+        ' inventory entry, for example "stattrak_cache_5,Factory New".
+        Dim wonitem As String = My.Settings.inventory(My.Settings.inventory.Count - 1).Split(",")(0)
+        Dim stattrak As Boolean = wonitem.StartsWith("stattrak")
+        Dim collection As String = wonitem.Replace("stattrak_", "")
+        ' Grades: 0 consumer, 1 industrial, 2 mil-spec, 3 restricted, 4 classified, 5 covert, 6 knife.
+        ' Souvenir packages have no knife; weapon cases run from mil-spec to covert.
+        Dim lowest As Integer = 0
+        Dim highest As Integer
+        If collection.StartsWith("cache_") Then
+            lowest = 1
+            highest = 3
+        ElseIf collection.StartsWith("cobblestone_") Then
+            highest = 5
+        ElseIf collection.StartsWith("inferno_") Then
+            highest = 2
+        ElseIf collection.StartsWith("overpass_") Then
+            highest = 4
+        ElseIf collection.StartsWith("dust2_") Or collection.StartsWith("mirage_") Or collection.StartsWith("train_") Then
+            highest = 3
+        Else
+            lowest = 2
+            highest = 5
+        End If
+        Dim grademax() As Integer = {consumerdroploot_max, industrialdroploot_max, milspecdroploot_max, restricteddroploot_max, classifieddroploot_max}
+        Dim grade As Integer = lowest
+        Do While grade < highest AndAlso theloot >= grademax(grade)
+            grade += 1
+        Loop
+        If highest = 5 And lowest = 2 And theloot = knifedroploot Then
+            grade = 6
+        End If
+
+        If grade = 0 Then
+            commonsound()
+            xp += If(stattrak, stattrakconsumerxp, consumerxp) * xprate
+        ElseIf grade = 1 Then
+            uncommonsound()
+            xp += If(stattrak, stattrakindustrialxp, industrialxp) * xprate
+        ElseIf grade = 2 Then
+            raresound()
+            xp += If(stattrak, stattrakbluexp, bluexp) * xprate
+            My.Settings.milspecs += 1
+            If stattrak Then My.Settings.stattrakmilspec += 1
+        ElseIf grade = 3 Then
+            mythicalsound()
+            xp += If(stattrak, stattrakpurplexp, purplexp) * xprate
+            My.Settings.restricteds += 1
+            If stattrak Then My.Settings.stattrakrestricted += 1
+        ElseIf grade = 4 Then
+            legendarysound()
+            xp += If(stattrak, stattrakpinkxp, pinkxp) * xprate
+            My.Settings.classifieds += 1
+            If stattrak Then My.Settings.stattrakclassified += 1
+        ElseIf grade = 5 Then
+            legendarysound()
+            xp += If(stattrak, stattrakredxp, redxp) * xprate
+            My.Settings.coverts += 1
+            If stattrak Then My.Settings.stattrakcovert += 1
+        Else
+            legendarysound()
+            xp += If(stattrak, stattrakknifexp, knifexp) * xprate
+            My.Settings.knivez += 1
+            If stattrak Then My.Settings.stattrakknife += 1
+        End If
+        updateshit()
+        My.Settings.Save()
+    End Sub
+
 End Class

@@ -84,7 +84,7 @@ Partial Public Class Form1
         Cursor.Current = Cursors.WaitCursor
 
         Try
-            Dim objRequest As HttpWebRequest = WebRequest.Create("https://steamcommunity.com/market/priceoverview/?currency=1&appid=730&market_hash_name=" & marketname)
+            Dim objRequest As HttpWebRequest = WebRequest.Create(My.Settings.marketaddress & "/market/priceoverview/?currency=1&appid=730&market_hash_name=" & marketname)
             objResponse = objRequest.GetResponse()
 
             Dim reader As StreamReader = New StreamReader(objResponse.GetResponseStream)
@@ -113,6 +113,48 @@ Partial Public Class Form1
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' Sells the clicked inventory tile (Name = the item, Tag = its wear condition) for its market
+    ''' price, or for an offline price made from its wear when the market does not answer. The money
+    ''' goes to the bank balance with a statement line.
+    ''' </summary>
+    Private Sub pic_Click(sender As Object, e As EventArgs)
+        Dim pic As PictureBox = sender
+        gunname = pic.Name & " (" & pic.Tag & ")"
+
+        ' Better wear sells for more. randommarketprice is in cents, so the offline price is never 0.
+        If pic.Tag = "Factory New" Then
+            conditionprice = 1
+        ElseIf pic.Tag = "Minimal Wear" Then
+            conditionprice = 0.8
+        ElseIf pic.Tag = "Field-Tested" Then
+            conditionprice = 0.6
+        ElseIf pic.Tag = "Well-Worn" Then
+            conditionprice = 0.4
+        Else
+            conditionprice = 0.2
+        End If
+        randommarketprice = RND.Next(10, 1001)
+        gunprice = Math.Round(marketprice * conditionprice * randommarketprice / 100, 2)
+
+        getmarketprice()
+        ' The market answers "1.23" whatever the culture, so a string is read with the invariant one.
+        Dim price As Double = If(TypeOf finalprice Is String, Double.Parse(finalprice, Globalization.CultureInfo.InvariantCulture), finalprice)
+        totalprice = price.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
+
+        If MsgBox("Sell " & gunname & " for $" & totalprice & "?", MsgBoxStyle.YesNo, "GO Case Simulator") = MsgBoxResult.Yes Then
+            My.Settings.bankbalance += price
+            My.Settings.statements.Add("Sold " & gunname & " for $" & totalprice)
+            Dim index As Integer = My.Settings.inventory.IndexOf(pic.Name & "," & pic.Tag)
+            My.Settings.inventory.RemoveAt(index)
+            deletegun = True
+            ListBox1.Items.RemoveAt(index)
+            inventorypanel.Controls.Remove(pic)
+            My.Settings.Save()
+            marketactivity.moneybalance.Text = My.Settings.bankbalance
+        End If
+    End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         If My.Settings.resetinventory = True Then

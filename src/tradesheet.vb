@@ -128,6 +128,31 @@ Public NotInheritable Class tradesheet
     End Sub
 
     ''' <summary>
+    ''' Plays the reward's drop sound and gives its XP. The reward is one grade above the contract's
+    ''' flag, and StatTrak when its name is.
+    ''' </summary>
+    Sub lootsound()
+        Dim stattrak As Boolean = aryTextFile(0).StartsWith("stattrak")
+        If My.Settings.consumer_contract = True Then
+            uncommonsound()
+            Form1.xp += If(stattrak, Form1.stattrakindustrialxp, Form1.industrialxp) * Form1.xprate
+        ElseIf My.Settings.industrial_contract = True Then
+            raresound()
+            Form1.xp += If(stattrak, Form1.stattrakbluexp, Form1.bluexp) * Form1.xprate
+        ElseIf My.Settings.milspec_contract = True Then
+            mythicalsound()
+            Form1.xp += If(stattrak, Form1.stattrakpurplexp, Form1.purplexp) * Form1.xprate
+        ElseIf My.Settings.restricted_contract = True Then
+            legendarysound()
+            Form1.xp += If(stattrak, Form1.stattrakpinkxp, Form1.pinkxp) * Form1.xprate
+        ElseIf My.Settings.classified_contract = True Then
+            legendarysound()
+            Form1.xp += If(stattrak, Form1.stattrakredxp, Form1.redxp) * Form1.xprate
+        End If
+        Form1.updateshit()
+    End Sub
+
+    ''' <summary>
     ''' Timer1 ticks every 700 ms, so the reward appears on the second tick, about 1.4 s after
     ''' submitting. This leaves time for the seal sound to play first.
     ''' </summary>
