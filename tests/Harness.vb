@@ -23,14 +23,20 @@ Friend Module Harness
         End Get
     End Property
 
-    ''' <summary>Runs body on a new UI thread with the saved game at its defaults.</summary>
-    Public Sub Game(body As Action)
+    ''' <summary>
+    ''' Runs body on a new UI thread, with the saved game at its defaults unless fresh is False (a
+    ''' restart of the program over the saved game).
+    ''' </summary>
+    Public Sub Game(body As Action, Optional fresh As Boolean = True)
         Dim failure As Exception = Nothing
         Dim ui As New Thread(
             Sub()
                 Try
-                    Settings.Reset()
-                    Settings("marketaddress") = NoMarket
+                    If fresh Then
+                        Settings.Reset()
+                        Settings("marketaddress") = NoMarket
+                    End If
+                    NameImages()
                     body()
                 Catch ex As Exception
                     failure = ex
@@ -44,6 +50,38 @@ Friend Module Harness
         ui.Start()
         ui.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Has every picture that My.Resources hands out carry its resource name in Tag, so a test can
+    ''' tell which of the (all blank) pictures a control shows.
+    ''' </summary>
+    Private Sub NameImages()
+        Dim resources As Type = GetType(Form1).Assembly.GetType("casesimulator.My.Resources.Resources")
+        resources.GetField("resourceMan", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, New NamedResources())
+    End Sub
+
+    Private Class NamedResources
+        Inherits Resources.ResourceManager
+
+        Public Sub New()
+            MyBase.New("casesimulator.Resources", GetType(Form1).Assembly)
+        End Sub
+
+        Public Overrides Function GetObject(name As String, culture As Globalization.CultureInfo) As Object
+            Dim found As Object = MyBase.GetObject(name, culture)
+            If TypeOf found Is Image Then CType(found, Image).Tag = name
+            Return found
+        End Function
+    End Class
+
+    ''' <summary>Reads or writes a private field of the program, for a state that no control shows.</summary>
+    Public Function Field(target As Object, name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
+    End Function
+
+    Public Sub SetField(target As Object, name As String, value As Object)
+        target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(target, value)
     End Sub
 
     ''' <summary>Starts the main window as the program does and waits for its prices.</summary>
