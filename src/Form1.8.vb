@@ -148,7 +148,10 @@ Partial Public Class Form1
             My.Settings.statements.Add("Sold " & gunname & " for $" & totalprice)
             Dim index As Integer = My.Settings.inventory.IndexOf(pic.Name & "," & pic.Tag)
             My.Settings.inventory.RemoveAt(index)
-            deletegun = True
+            ' Clearing the selection raises SelectedIndexChanged once, and deletegun keeps that from
+            ' adding a tile; with nothing selected, removing the entry raises nothing.
+            deletegun = ListBox1.SelectedIndex <> -1
+            ListBox1.SelectedIndex = -1
             ListBox1.Items.RemoveAt(index)
             inventorypanel.Controls.Remove(pic)
             My.Settings.Save()

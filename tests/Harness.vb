@@ -32,10 +32,8 @@ Friend Module Harness
         Dim ui As New Thread(
             Sub()
                 Try
-                    If fresh Then
-                        Settings.Reset()
-                        Settings("marketaddress") = NoMarket
-                    End If
+                    If fresh Then Settings.Reset()
+                    Settings("marketaddress") = NoMarket
                     NameImages()
                     body()
                 Catch ex As Exception
@@ -84,11 +82,23 @@ Friend Module Harness
         target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(target, value)
     End Sub
 
-    ''' <summary>Starts the main window as the program does and waits for its prices.</summary>
+    ''' <summary>Starts the market stand-in on a free port of this machine and points the game at it.</summary>
+    Public Function OpenMarket(listings As String) As Market
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, listings)
+        Settings("marketaddress") = "http://127.0.0.1:" & port
+        Return New Market(file, port)
+    End Function
+
+    ''' <summary>Starts the main window as the program does and waits until its prices are in and Dialog1 is gone.</summary>
     Public Function Start() As Form1
         Dim main As Form1 = Forms.Form1
         main.Show()
-        Pump(Function() main.pricepackage7 IsNot Nothing)
+        Pump(Function() main.pricepackage7 IsNot Nothing AndAlso Not Application.OpenForms.OfType(Of Dialog1).Any())
         Return main
     End Function
 

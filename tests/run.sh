@@ -9,7 +9,7 @@ export XDG_DATA_HOME="$(mktemp -d)" MONO_IOMAP=all
 cp stubs/asoundrc "$XDG_DATA_HOME/.asoundrc"
 log="$XDG_DATA_HOME/tests.log"
 HOME="$XDG_DATA_HOME" xvfb-run -a -s "-screen 0 1400x900x24" mono tests/bin/xunit.console.exe tests/bin/casesimulator.Tests.dll \
-    -noappdomain -parallel none 2>&1 | grep -v '^ALSA lib' | tee "$log" || true
+    -noappdomain -parallel none 2>&1 | grep --line-buffered -v '^ALSA lib' | tee "$log" || true
 summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$log" | tail -n 1)
 if [ -z "$summary" ]; then
     echo "tests: no summary"
