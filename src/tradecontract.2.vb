@@ -225,22 +225,22 @@ Partial Public Class tradecontract
                 tradeListBox2.Items.Add("stattrakesports2013_")
             End If
         End If
-        If tradeListBox2.Items.Contains("stattrakesportswinter") Then
+        If tradeListBox2.Items.Contains("stattrakesportswinter_") Then
         Else
             If stattrakesportswinter = True Then
-                tradeListBox2.Items.Add("stattrakesportswinter")
+                tradeListBox2.Items.Add("stattrakesportswinter_")
             End If
         End If
-        If tradeListBox2.Items.Contains("stattrakesports2014_0") Then
+        If tradeListBox2.Items.Contains("stattrakesports2014_") Then
         Else
             If stattrakesports2014 = True Then
-                tradeListBox2.Items.Add("stattrakesports2014_0")
+                tradeListBox2.Items.Add("stattrakesports2014_")
             End If
         End If
-        If tradeListBox2.Items.Contains("stattrakhuntsman_0") Then
+        If tradeListBox2.Items.Contains("stattrakhuntsman_") Then
         Else
             If stattrakhuntsman = True Then
-                tradeListBox2.Items.Add("stattrakhuntsman_0")
+                tradeListBox2.Items.Add("stattrakhuntsman_")
             End If
         End If
         If tradeListBox2.Items.Contains("stattrakbravo_") Then
@@ -255,10 +255,10 @@ Partial Public Class tradecontract
                 tradeListBox2.Items.Add("stattrakbreakout_")
             End If
         End If
-        If tradeListBox2.Items.Contains("stattrakphoenix_0") Then
+        If tradeListBox2.Items.Contains("stattrakphoenix_") Then
         Else
             If stattrakphoenix = True Then
-                tradeListBox2.Items.Add("stattrakphoenix_0")
+                tradeListBox2.Items.Add("stattrakphoenix_")
             End If
         End If
         If tradeListBox2.Items.Contains("stattrakvan_") Then
@@ -273,10 +273,10 @@ Partial Public Class tradecontract
                 tradeListBox2.Items.Add("stattrakchroma_")
             End If
         End If
-        If tradeListBox2.Items.Contains("stattrakwinteroffensive_") Then
+        If tradeListBox2.Items.Contains("stattrakwinoff_") Then
         Else
             If stattrakwinoff = True Then
-                tradeListBox2.Items.Add("stattrakwinteroffensive_")
+                tradeListBox2.Items.Add("stattrakwinoff_")
             End If
         End If
         If tradeListBox2.Items.Contains("stattrakchroma2_") Then

@@ -2156,241 +2156,241 @@ Partial Public NotInheritable Class tradecontract
 
             ' Keys 1 to 12 follow plain esportswinter with stattrak grades. Key 13 gives plain
             ' knife.
-            If aryTextFile(0) = "stattrakesportswinter1" Then
+            If aryTextFile(0) = "stattrakesportswinter_1" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter2" Then
+            If aryTextFile(0) = "stattrakesportswinter_2" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter3" Then
+            If aryTextFile(0) = "stattrakesportswinter_3" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter4" Then
+            If aryTextFile(0) = "stattrakesportswinter_4" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter5" Then
+            If aryTextFile(0) = "stattrakesportswinter_5" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter6" Then
+            If aryTextFile(0) = "stattrakesportswinter_6" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesportswinter7" Then
+            If aryTextFile(0) = "stattrakesportswinter_7" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesportswinter8" Then
+            If aryTextFile(0) = "stattrakesportswinter_8" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesportswinter9" Then
+            If aryTextFile(0) = "stattrakesportswinter_9" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesportswinter10" Then
+            If aryTextFile(0) = "stattrakesportswinter_10" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesportswinter11" Then
+            If aryTextFile(0) = "stattrakesportswinter_11" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesportswinter12" Then
+            If aryTextFile(0) = "stattrakesportswinter_12" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakesportswinter13" Then
+            If aryTextFile(0) = "stattrakesportswinter_13" Then
                 wepgrade = "knife"
             End If
 
             ' Same leading-zero numbering as the plain set. 01 to 017 follow it with stattrak
             ' grades, and 018 gives plain knife.
-            If aryTextFile(0) = "stattrakesports2014_01" Then
+            If aryTextFile(0) = "stattrakesports2014_1" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_02" Then
+            If aryTextFile(0) = "stattrakesports2014_2" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_03" Then
+            If aryTextFile(0) = "stattrakesports2014_3" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_04" Then
+            If aryTextFile(0) = "stattrakesports2014_4" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_05" Then
+            If aryTextFile(0) = "stattrakesports2014_5" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_06" Then
+            If aryTextFile(0) = "stattrakesports2014_6" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakesports2014_07" Then
+            If aryTextFile(0) = "stattrakesports2014_7" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesports2014_08" Then
+            If aryTextFile(0) = "stattrakesports2014_8" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesports2014_09" Then
+            If aryTextFile(0) = "stattrakesports2014_9" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesports2014_010" Then
+            If aryTextFile(0) = "stattrakesports2014_10" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesports2014_011" Then
+            If aryTextFile(0) = "stattrakesports2014_11" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakesports2014_012" Then
+            If aryTextFile(0) = "stattrakesports2014_12" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesports2014_013" Then
+            If aryTextFile(0) = "stattrakesports2014_13" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesports2014_014" Then
+            If aryTextFile(0) = "stattrakesports2014_14" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesports2014_015" Then
+            If aryTextFile(0) = "stattrakesports2014_15" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakesports2014_016" Then
+            If aryTextFile(0) = "stattrakesports2014_16" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakesports2014_017" Then
+            If aryTextFile(0) = "stattrakesports2014_17" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakesports2014_018" Then
+            If aryTextFile(0) = "stattrakesports2014_18" Then
                 wepgrade = "knife"
             End If
 
             ' Same leading-zero numbering as the plain set. 01 to 015 follow it with stattrak
             ' grades, and 016 gives plain knife.
-            If aryTextFile(0) = "stattrakhuntsman_01" Then
+            If aryTextFile(0) = "stattrakhuntsman_1" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_02" Then
+            If aryTextFile(0) = "stattrakhuntsman_2" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_03" Then
+            If aryTextFile(0) = "stattrakhuntsman_3" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_04" Then
+            If aryTextFile(0) = "stattrakhuntsman_4" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_05" Then
+            If aryTextFile(0) = "stattrakhuntsman_5" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_06" Then
+            If aryTextFile(0) = "stattrakhuntsman_6" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_07" Then
+            If aryTextFile(0) = "stattrakhuntsman_7" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_08" Then
+            If aryTextFile(0) = "stattrakhuntsman_8" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_09" Then
+            If aryTextFile(0) = "stattrakhuntsman_9" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_010" Then
+            If aryTextFile(0) = "stattrakhuntsman_10" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_011" Then
+            If aryTextFile(0) = "stattrakhuntsman_11" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_012" Then
+            If aryTextFile(0) = "stattrakhuntsman_12" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_013" Then
+            If aryTextFile(0) = "stattrakhuntsman_13" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_014" Then
+            If aryTextFile(0) = "stattrakhuntsman_14" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_015" Then
+            If aryTextFile(0) = "stattrakhuntsman_15" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakhuntsman_016" Then
+            If aryTextFile(0) = "stattrakhuntsman_16" Then
                 wepgrade = "knife"
             End If
 
             ' Same leading-zero numbering as the plain set. 01 to 013 follow it with stattrak
             ' grades, and 014 gives plain knife.
-            If aryTextFile(0) = "stattrakphoenix_01" Then
+            If aryTextFile(0) = "stattrakphoenix_1" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakphoenix_02" Then
+            If aryTextFile(0) = "stattrakphoenix_2" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakphoenix_03" Then
+            If aryTextFile(0) = "stattrakphoenix_3" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakphoenix_04" Then
+            If aryTextFile(0) = "stattrakphoenix_4" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakphoenix_05" Then
+            If aryTextFile(0) = "stattrakphoenix_5" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakphoenix_06" Then
+            If aryTextFile(0) = "stattrakphoenix_6" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakphoenix_07" Then
+            If aryTextFile(0) = "stattrakphoenix_7" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakphoenix_08" Then
+            If aryTextFile(0) = "stattrakphoenix_8" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakphoenix_09" Then
+            If aryTextFile(0) = "stattrakphoenix_9" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakphoenix_010" Then
+            If aryTextFile(0) = "stattrakphoenix_10" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakphoenix_011" Then
+            If aryTextFile(0) = "stattrakphoenix_11" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakphoenix_012" Then
+            If aryTextFile(0) = "stattrakphoenix_12" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakphoenix_013" Then
+            If aryTextFile(0) = "stattrakphoenix_13" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakphoenix_014" Then
+            If aryTextFile(0) = "stattrakphoenix_14" Then
                 wepgrade = "knife"
             End If
 
             ' Keys 1 to 13 follow plain winteroffensive with stattrak grades. Key 14 gives plain
             ' knife.
-            If aryTextFile(0) = "stattrakwinteroffensive_1" Then
+            If aryTextFile(0) = "stattrakwinoff_1" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_2" Then
+            If aryTextFile(0) = "stattrakwinoff_2" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_3" Then
+            If aryTextFile(0) = "stattrakwinoff_3" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_4" Then
+            If aryTextFile(0) = "stattrakwinoff_4" Then
                 wepgrade = "stattrakmilspec"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_5" Then
+            If aryTextFile(0) = "stattrakwinoff_5" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_6" Then
+            If aryTextFile(0) = "stattrakwinoff_6" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_7" Then
+            If aryTextFile(0) = "stattrakwinoff_7" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_8" Then
+            If aryTextFile(0) = "stattrakwinoff_8" Then
                 wepgrade = "stattrakrestricted"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_9" Then
+            If aryTextFile(0) = "stattrakwinoff_9" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_10" Then
+            If aryTextFile(0) = "stattrakwinoff_10" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_11" Then
+            If aryTextFile(0) = "stattrakwinoff_11" Then
                 wepgrade = "stattrakclassified"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_12" Then
+            If aryTextFile(0) = "stattrakwinoff_12" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_13" Then
+            If aryTextFile(0) = "stattrakwinoff_13" Then
                 wepgrade = "stattrakcovert"
             End If
-            If aryTextFile(0) = "stattrakwinteroffensive_14" Then
+            If aryTextFile(0) = "stattrakwinoff_14" Then
                 wepgrade = "knife"
             End If
 

@@ -960,106 +960,106 @@ Partial Public NotInheritable Class tradecontract
             stattrakesports2013 = True
 
         End If
-        ' The winter esports names have no underscore before the number: "stattrakesportswinter1"
-        ' to "stattrakesportswinter11", eleven names in all, each setting stattrakesportswinter.
-        If thepicname = "stattrakesportswinter1" Then
+        ' The winter esports names have no underscore before the number: "stattrakesportswinter_1"
+        ' to "stattrakesportswinter_11", eleven names in all, each setting stattrakesportswinter.
+        If thepicname = "stattrakesportswinter_1" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter2" Then
+        If thepicname = "stattrakesportswinter_2" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter3" Then
+        If thepicname = "stattrakesportswinter_3" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter4" Then
+        If thepicname = "stattrakesportswinter_4" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter5" Then
+        If thepicname = "stattrakesportswinter_5" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter6" Then
+        If thepicname = "stattrakesportswinter_6" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter7" Then
+        If thepicname = "stattrakesportswinter_7" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter8" Then
+        If thepicname = "stattrakesportswinter_8" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter9" Then
+        If thepicname = "stattrakesportswinter_9" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter10" Then
+        If thepicname = "stattrakesportswinter_10" Then
 
             stattrakesportswinter = True
 
         End If
-        If thepicname = "stattrakesportswinter11" Then
+        If thepicname = "stattrakesportswinter_11" Then
 
             stattrakesportswinter = True
 
         End If
         ' This group pads single digits with a zero, "_01" to "_09". "stattrakesports2014_1" does
         ' not match any entry here.
-        If thepicname = "stattrakesports2014_01" Then
+        If thepicname = "stattrakesports2014_1" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_02" Then
+        If thepicname = "stattrakesports2014_2" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_03" Then
+        If thepicname = "stattrakesports2014_3" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_04" Then
+        If thepicname = "stattrakesports2014_4" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_05" Then
+        If thepicname = "stattrakesports2014_5" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_06" Then
+        If thepicname = "stattrakesports2014_6" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_07" Then
+        If thepicname = "stattrakesports2014_7" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_08" Then
+        If thepicname = "stattrakesports2014_8" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_09" Then
+        If thepicname = "stattrakesports2014_9" Then
 
             stattrakesports2014 = True
 
@@ -1067,218 +1067,218 @@ Partial Public NotInheritable Class tradecontract
         ' From the tenth item on, this group keeps the leading zero, so the number is written
         ' "_010", "_011" and so on up to "_015". A name like "stattrakesports2014_10" matches
         ' nothing and sets no flag.
-        If thepicname = "stattrakesports2014_010" Then
+        If thepicname = "stattrakesports2014_10" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_011" Then
+        If thepicname = "stattrakesports2014_11" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_012" Then
+        If thepicname = "stattrakesports2014_12" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_013" Then
+        If thepicname = "stattrakesports2014_13" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_014" Then
+        If thepicname = "stattrakesports2014_14" Then
 
             stattrakesports2014 = True
 
         End If
-        If thepicname = "stattrakesports2014_015" Then
+        If thepicname = "stattrakesports2014_15" Then
 
             stattrakesports2014 = True
 
         End If
         ' Huntsman names are padded the same way as the 2014 esports group: "_01" through "_09",
         ' then "_010" through "_013".
-        If thepicname = "stattrakhuntsman_01" Then
+        If thepicname = "stattrakhuntsman_1" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_02" Then
+        If thepicname = "stattrakhuntsman_2" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_03" Then
+        If thepicname = "stattrakhuntsman_3" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_04" Then
+        If thepicname = "stattrakhuntsman_4" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_05" Then
+        If thepicname = "stattrakhuntsman_5" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_06" Then
+        If thepicname = "stattrakhuntsman_6" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_07" Then
+        If thepicname = "stattrakhuntsman_7" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_08" Then
+        If thepicname = "stattrakhuntsman_8" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_09" Then
+        If thepicname = "stattrakhuntsman_9" Then
 
             stattrakhuntsman = True
 
         End If
 
-        ' This group also keeps the leading zero past nine, so "stattrakhuntsman_010" to
-        ' "stattrakhuntsman_013" are the only valid forms. "stattrakhuntsman_10" sets nothing.
-        If thepicname = "stattrakhuntsman_010" Then
+        ' This group also keeps the leading zero past nine, so "stattrakhuntsman_10" to
+        ' "stattrakhuntsman_13" are the only valid forms. "stattrakhuntsman_10" sets nothing.
+        If thepicname = "stattrakhuntsman_10" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_011" Then
+        If thepicname = "stattrakhuntsman_11" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_012" Then
+        If thepicname = "stattrakhuntsman_12" Then
 
             stattrakhuntsman = True
 
         End If
-        If thepicname = "stattrakhuntsman_013" Then
+        If thepicname = "stattrakhuntsman_13" Then
 
             stattrakhuntsman = True
 
         End If
         ' Phoenix names follow the same zero-padded pattern: "_01" through "_09", then "_010" and
         ' "_011".
-        If thepicname = "stattrakphoenix_01" Then
+        If thepicname = "stattrakphoenix_1" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_02" Then
+        If thepicname = "stattrakphoenix_2" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_03" Then
+        If thepicname = "stattrakphoenix_3" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_04" Then
+        If thepicname = "stattrakphoenix_4" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_05" Then
+        If thepicname = "stattrakphoenix_5" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_06" Then
+        If thepicname = "stattrakphoenix_6" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_07" Then
+        If thepicname = "stattrakphoenix_7" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_08" Then
+        If thepicname = "stattrakphoenix_8" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_09" Then
+        If thepicname = "stattrakphoenix_9" Then
 
             stattrakphoenix = True
 
         End If
-        ' Again "_010" and "_011", not "_10" and "_11". The group runs from "stattrakphoenix_01"
-        ' to "stattrakphoenix_011".
-        If thepicname = "stattrakphoenix_010" Then
+        ' Again "_010" and "_011", not "_10" and "_11". The group runs from "stattrakphoenix_1"
+        ' to "stattrakphoenix_11".
+        If thepicname = "stattrakphoenix_10" Then
 
             stattrakphoenix = True
 
         End If
-        If thepicname = "stattrakphoenix_011" Then
+        If thepicname = "stattrakphoenix_11" Then
 
             stattrakphoenix = True
 
         End If
         ' The names spell out "winteroffensive", but the flag is stattrakwinoff. Numbers run from
         ' 1 to 11.
-        If thepicname = "stattrakwinteroffensive_1" Then
+        If thepicname = "stattrakwinoff_1" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_2" Then
+        If thepicname = "stattrakwinoff_2" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_3" Then
+        If thepicname = "stattrakwinoff_3" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_4" Then
+        If thepicname = "stattrakwinoff_4" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_5" Then
+        If thepicname = "stattrakwinoff_5" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_6" Then
+        If thepicname = "stattrakwinoff_6" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_7" Then
+        If thepicname = "stattrakwinoff_7" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_8" Then
+        If thepicname = "stattrakwinoff_8" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_9" Then
+        If thepicname = "stattrakwinoff_9" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_10" Then
+        If thepicname = "stattrakwinoff_10" Then
 
             stattrakwinoff = True
 
         End If
-        If thepicname = "stattrakwinteroffensive_11" Then
+        If thepicname = "stattrakwinoff_11" Then
 
             stattrakwinoff = True
 

@@ -337,7 +337,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.classified_contract = True Then
                 randomitem = ctdrnd.Next(9, 10)
             End If
-        ElseIf chancecasename = "stattrakesportswinter" Then
+        ElseIf chancecasename = "stattrakesportswinter_" Then
             If My.Settings.milspec_contract = True Then
                 randomitem = ctdrnd.Next(7, 9)
             ElseIf My.Settings.restricted_contract = True Then
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.classified_contract = True Then
                 randomitem = ctdrnd.Next(12, 13)
             End If
-        ElseIf chancecasename = "stattrakesports2014_0" Then
+        ElseIf chancecasename = "stattrakesports2014_" Then
             If My.Settings.milspec_contract = True Then
                 randomitem = ctdrnd.Next(7, 12)
             ElseIf My.Settings.restricted_contract = True Then
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.classified_contract = True Then
                 randomitem = ctdrnd.Next(16, 18)
             End If
-        ElseIf chancecasename = "stattrakhuntsman_0" Then
+        ElseIf chancecasename = "stattrakhuntsman_" Then
             If My.Settings.milspec_contract = True Then
                 randomitem = ctdrnd.Next(7, 11)
             ElseIf My.Settings.restricted_contract = True Then
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.classified_contract = True Then
                 randomitem = ctdrnd.Next(14, 16)
             End If
-        ElseIf chancecasename = "stattrakphoenix_0" Then
+        ElseIf chancecasename = "stattrakphoenix_" Then
             If My.Settings.milspec_contract = True Then
                 randomitem = ctdrnd.Next(5, 9)
             ElseIf My.Settings.restricted_contract = True Then
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.classified_contract = True Then
                 randomitem = ctdrnd.Next(12, 14)
             End If
-        ElseIf chancecasename = "stattrakwinteroffensive_" Then
+        ElseIf chancecasename = "stattrakwinoff_" Then
             If My.Settings.milspec_contract = True Then
                 randomitem = ctdrnd.Next(5, 9)
             ElseIf My.Settings.restricted_contract = True Then

@@ -71,6 +71,10 @@ Friend Module Harness
             If TypeOf found Is Image Then CType(found, Image).Tag = name
             Return found
         End Function
+
+        Public Overrides Function GetObject(name As String) As Object
+            Return GetObject(name, Nothing)
+        End Function
     End Class
 
     ''' <summary>Reads or writes a private field of the program, for a state that no control shows.</summary>
