@@ -65,4 +65,27 @@ Public Class TradeTests
                  Assert.False(contract.Button19.Enabled)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub StatTrakContractGivesAStatTrakRewardOfItsCollectionAndItsXp()
+        Game(Sub()
+                 Dim contract = OpenContract(Enumerable.Repeat("stattrakphoenix_1,Minimal Wear", 10).ToArray())
+                 For item = 1 To 10
+                     Choose(contract, "stattrakphoenix_1")
+                 Next
+                 Assert.True(contract.restricted.Checked And contract.CheckBox4.Checked)
+                 Raise(contract.Timer1, "OnTick")
+                 contract.Button19.PerformClick()
+                 Dim reward As String = Settings.tradecontractloot.Split(","c)(0)
+                 Assert.InRange(CInt(reward.Substring("stattrakphoenix_".Length)), 5, 8)
+                 Dim sheet = Forms.tradesheet
+                 Raise(sheet.PictureBox2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                 Dim xp As Integer = Forms.Form1.xp
+                 sheet.Button19.PerformClick()
+                 Raise(sheet.Timer1, "OnTick")
+                 Raise(sheet.Timer1, "OnTick")
+                 Assert.Equal(reward, sheet.craftedwep.Image.Tag)
+                 Assert.Equal(xp + 60, Forms.Form1.xp)
+             End Sub)
+    End Sub
 End Class
