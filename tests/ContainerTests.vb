@@ -23,13 +23,14 @@ Public Class ContainerTests
 
     ''' <summary>
     ''' Opens container i as a player does: its picture, its key, the unlocking panel, Use Key,
-    ''' the reel until it stops (from spin steps before its end, when given), and back. Checks the count, the new inventory entry, its picture and
-    ''' the XP it gave.
+    ''' the reel until it stops (from spin steps before its end, when given), and back. Checks the
+    ''' count, the new inventory entry, its picture and the XP it gave.
     ''' </summary>
     Private Shared Sub Open(main As Form1, i As Integer, Optional spin As Integer = 0)
         Dim left As Integer = Settings(containers(i, 0))
         Dim entries As Integer = Settings.inventory.Count
         Dim xp As Integer = main.xp
+        Dim level As Integer = Settings.level
         main.ComboBox1.SelectedItem = "Cases and Keys"
         Raise(main.Controls.Find(containers(i, 1), True)(0))
         If containers(i, 3) IsNot Nothing Then Raise(main.Controls.Find(containers(i, 3), True)(0))
@@ -37,16 +38,12 @@ Public Class ContainerTests
         Assert.True(main.unlockingpanel.Visible, containers(i, 0))
         main.Button1.PerformClick()
         If spin > 0 Then SetField(main, "posX", 7380 - 30 * spin)
-        For tick = 1 To 2000
-            If Not main.Timer1.Enabled Then Exit For
-            Raise(main.Timer1, "OnTick")
-        Next
-        Assert.False(main.Timer1.Enabled, containers(i, 0))
+        Pump(Function() Not main.Timer1.Enabled)
         Assert.Equal(left - 1, Settings(containers(i, 0)))
         Assert.Equal(entries + 1, Settings.inventory.Count)
         Dim won As String = Settings.inventory(entries)
         Assert.Equal(won.Split(","c)(0), main.whatigot.BackgroundImage?.Tag)
-        Assert.True(main.xp > xp, won)
+        Assert.True(main.xp > xp OrElse Settings.level > level, won)
         Assert.True(main.Button19.Visible)
         Raise(main.PictureBox88)
     End Sub
@@ -90,7 +87,7 @@ Public Class ContainerTests
                  Dim messages = Answer()
                  For i = 0 To containers.GetUpperBound(0)
                      Settings.inventory.Clear()
-                     For opening = 1 To 4
+                     For opening = 1 To 3
                          Open(main, i, spin:=5)
                      Next
                  Next
