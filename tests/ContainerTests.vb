@@ -23,10 +23,11 @@ Public Class ContainerTests
 
     ''' <summary>
     ''' Opens container i as a player does: its picture, its key, the unlocking panel, Use Key,
-    ''' the reel until it stops (from spin steps before its end, when given), and back. Checks the
-    ''' count, the new inventory entry, its picture and the XP it gave.
+    ''' the reel until it stops (from spin steps before its end, when given), and back (the back
+    ''' arrow unless given). Checks the count, the new inventory entry, its picture and the XP it
+    ''' gave.
     ''' </summary>
-    Private Shared Sub Open(main As Form1, i As Integer, Optional spin As Integer = 0)
+    Private Shared Sub Open(main As Form1, i As Integer, Optional spin As Integer = 0, Optional back As Control = Nothing)
         Dim left As Integer = Settings(containers(i, 0))
         Dim entries As Integer = Settings.inventory.Count
         Dim xp As Integer = main.xp
@@ -45,7 +46,7 @@ Public Class ContainerTests
         Assert.Equal(won.Split(","c)(0), main.whatigot.BackgroundImage?.Tag)
         Assert.True(main.xp > xp OrElse Settings.level > level, won)
         Assert.True(main.Button19.Visible)
-        Raise(main.PictureBox88)
+        Raise(If(back, main.PictureBox88))
     End Sub
 
     <Fact>
@@ -54,13 +55,25 @@ Public Class ContainerTests
                  Settings.gocase1 = 2
                  Settings.gokey = 2
                  Dim main = Start()
-                 Open(main, 0)
+                 Open(main, 0, back:=main.Button19)
                  Assert.Equal(1, Settings.gokey)
                  Assert.Equal("1", main.Label13.Text)
                  Assert.Equal("1", main.Label6.Text)
                  Assert.Equal(1, Counters())
                  Assert.Equal(1, Settings.numberofcases)
                  Assert.Equal(1, main.ListBox1.Items.Count)
+
+                 ' Try Again keeps the case and key, so Use Key opens the next one.
+                 main.Button1.PerformClick()
+                 Pump(Function() Not main.Timer1.Enabled)
+                 Assert.Equal(0, Settings.gocase1)
+                 Assert.Equal(0, Settings.gokey)
+                 Assert.Equal(2, Settings.inventory.Count)
+                 Assert.Equal(2, Counters())
+                 main.Button2.PerformClick()
+                 Assert.False(main.unlockingpanel.Visible)
+                 Assert.True(main.inventorypanel.Visible)
+                 Assert.Equal(2, main.inventorypanel.Controls.Count)
              End Sub)
     End Sub
 
