@@ -404,6 +404,7 @@ Partial Public Class Form1
         ' Souvenir packages have no knife; weapon cases run from mil-spec to covert.
         Dim lowest As Integer = 0
         Dim highest As Integer
+        Dim weaponcase As Boolean = False
         If collection.StartsWith("cache_") Then
             lowest = 1
             highest = 3
@@ -416,6 +417,7 @@ Partial Public Class Form1
         ElseIf collection.StartsWith("dust2_") Or collection.StartsWith("mirage_") Or collection.StartsWith("train_") Then
             highest = 3
         Else
+            weaponcase = True
             lowest = 2
             highest = 5
         End If
@@ -424,7 +426,7 @@ Partial Public Class Form1
         Do While grade < highest AndAlso theloot >= grademax(grade)
             grade += 1
         Loop
-        If highest = 5 And lowest = 2 And theloot = knifedroploot Then
+        If weaponcase And theloot = knifedroploot Then
             grade = 6
         End If
 
