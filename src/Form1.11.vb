@@ -20,8 +20,8 @@ Partial Public Class Form1
             ' non-numeric text in the label, including an empty one, makes these lines throw.
             If second.Text <= 0 Then
                 ' The decrement below still runs in the same tick after this reset, so the label
-                ' shows 58 when the minute rolls over.
-                second.Text = 59
+                ' shows 59 when the minute rolls over.
+                second.Text = 60
                 minute.Text -= 1
             End If
 
@@ -64,6 +64,7 @@ Partial Public Class Form1
             ' 30 minutes of 60 seconds equals the 1800 ticks the bar counts, keeping the label and
             ' the bar in step after a payout.
             minute.Text = 30
+            second.Text = 0
             paychecktimer.Enabled = True
             TextBox1.Clear()
         Else

@@ -396,7 +396,7 @@ Partial Public Class Form1
         If My.Settings.maxlevel = True Then
             xptimer.Enabled = False
             xpmultiplier = 0
-            ProgressBar1.Value = 100
+            ProgressBar2.Value = 100
         End If
 
         ' The money timer's minutes, seconds and progress are restored from settings, so a

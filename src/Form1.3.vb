@@ -232,7 +232,7 @@ Partial Public Class Form1
             ranktitle.Text = "Global General Rank"
             My.Settings.maxlevel = True
             xpmultiplier = 0
-            ProgressBar1.Value = 100
+            ProgressBar2.Value = 100
         End If
 
         ' The ranklabel offset from ranktitle changes with the title group. Keep these bands in

@@ -33,10 +33,10 @@ Partial Public NotInheritable Class tradecontract
         End If
 
 
-        ' tradeListBox2 must hold at least one entry. With an empty list, Next(0, -1) throws
-        ' because the lower bound is above the upper one. With one entry, Next(0, 0) returns 0.
+        ' tradeListBox2 must hold at least one entry. The upper bound of Next is excluded, so every
+        ' entry can be picked; with an empty list, Next(0, 0) returns 0 and Items(0) throws.
         Dim ctdrnd As New Random
-        Dim ctdint As Integer = ctdrnd.Next(0, (tradeListBox2.Items.Count - 1))
+        Dim ctdint As Integer = ctdrnd.Next(0, tradeListBox2.Items.Count)
         ' The list entry is converted to String here, and it must exactly match one of the case
         ' prefixes below. A name that matches no branch leaves randomitem unchanged.
         Dim chancecasename As String = tradeListBox2.Items(ctdint)

@@ -28,6 +28,7 @@ Public Class MainWindowTests
     Public Sub PaycheckNeedsTheShownCode()
         Game(Sub()
                  Settings.moneyprogress = 1800
+                 Settings.moneysecond = 58
                  Dim main = Start()
                  Raise(main.paychecktimer, "OnTick")
                  Assert.True(main.authorizepanel.Visible)
@@ -47,20 +48,26 @@ Public Class MainWindowTests
                  Assert.Equal("600", Forms.marketactivity.moneybalance.Text)
                  Assert.False(main.authorizepanel.Visible)
                  Assert.Equal(0, main.ProgressBar3.Value)
-                 Assert.Equal("30", main.minute.Text)
+                 Assert.Equal("30:0", main.minute.Text & ":" & main.second.Text)
                  Assert.True(main.paychecktimer.Enabled)
              End Sub)
     End Sub
 
     <Fact>
-    Public Sub PaycheckCountdownRollsTheMinuteOver()
+    Public Sub PaycheckCountdownRunsFromThirtyMinutesToZeroWithTheBar()
         Game(Sub()
                  Dim main = Start()
                  Raise(main.paychecktimer, "OnTick")
-                 Assert.Equal("29", main.minute.Text)
-                 Assert.Equal("58", main.second.Text)
-                 Assert.Equal(1, main.ProgressBar3.Value)
-                 Assert.Equal("58", Forms.marketactivity.second.Text)
+                 Assert.Equal("29:59", main.minute.Text & ":" & main.second.Text)
+                 For tick = 2 To 1800
+                     Raise(main.paychecktimer, "OnTick")
+                 Next
+                 Assert.Equal("0:0", main.minute.Text & ":" & main.second.Text)
+                 Assert.Equal(1800, main.ProgressBar3.Value)
+                 Assert.False(main.authorizepanel.Visible)
+                 Raise(main.paychecktimer, "OnTick")
+                 Assert.True(main.authorizepanel.Visible)
+                 Assert.Equal("0:0", Forms.marketactivity.minute.Text & ":" & Forms.marketactivity.second.Text)
              End Sub)
     End Sub
 
@@ -82,7 +89,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LevelFortyStopsXp()
+    Public Sub LevelFortyStopsXpWithTheBarFullAndItsPopupShown()
         Game(Sub()
                  Settings.level = 39
                  Dim main = Start()
@@ -92,6 +99,11 @@ Public Class MainWindowTests
                  Assert.True(Settings.maxlevel)
                  Assert.False(main.xptimer.Enabled)
                  Assert.Equal("Global General Rank", main.ranktitle.Text)
+                 Assert.Equal(100, main.ProgressBar2.Value)
+                 Raise(main.cheevotimer, "OnTick")
+                 Assert.Equal("Mad Max (Level)", main.cheevotitle.Text)
+                 Raise(main.cheevoboxtimer, "OnTick")
+                 Assert.True(main.cheevobox.Visible)
              End Sub)
     End Sub
 

@@ -31,6 +31,27 @@ Public Class SellTests
     End Sub
 
     <Fact>
+    Public Sub NewPlayersSaleIsStillThereWhenTheSavedGameIsReadAgain()
+        Game(Sub()
+                 ' A new player's saved game as Mono writes it on the first run: both lists, still at
+                 ' their defaults (as the read below finds them), are saved as empty values. The program
+                 ' starts by reading it.
+                 For Each list In {"inventory", "statements"}
+                     Settings.PropertyValues(list).SerializedValue = Nothing
+                     Assert.Empty(Settings(list))
+                 Next
+                 Settings.Save()
+                 Settings.Reload()
+                 Dim main = TwoItems()
+                 Answer(DialogResult.Yes)
+                 Raise(main.inventorypanel.Controls(0))
+                 Settings.Reload()
+                 Assert.Equal({"mirage_3,Well-Worn"}, Settings.inventory.Cast(Of String))
+                 Assert.StartsWith("Sold cache_5 (Factory New) for $", Settings.statements.Cast(Of String).Single())
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnsweringNoKeepsEverything()
         Game(Sub()
                  Dim main = TwoItems()

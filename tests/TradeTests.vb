@@ -52,6 +52,26 @@ Public Class TradeTests
     End Sub
 
     <Fact>
+    Public Sub ContractOfTwoCollectionsRewardsFromEither()
+        Game(Sub()
+                 Dim contract = OpenContract(Enumerable.Repeat("mirage_3,Field-Tested", 5).Concat(Enumerable.Repeat("dust2_3,Field-Tested", 5)).ToArray())
+                 For item = 1 To 5
+                     Choose(contract, "mirage_3")
+                     Choose(contract, "dust2_3")
+                 Next
+                 Assert.Equal({"mirage_", "dust2_"}, contract.tradeListBox2.Items.Cast(Of String))
+                 Dim collections As New HashSet(Of String)
+                 For roll = 1 To 60
+                     Raise(contract.Timer1, "OnTick")
+                     contract.Button19.PerformClick()
+                     collections.Add(Settings.tradecontractloot.Split("_"c)(0))
+                     If collections.Count = 2 Then Exit For
+                 Next
+                 Assert.Equal({"dust2", "mirage"}, collections.OrderBy(Function(name) name))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StatTrakItemIsRefusedByAPlainContractAndSubmitWaitsForTen()
         Game(Sub()
                  Dim contract = OpenContract(Enumerable.Repeat("cache_2,Field-Tested", 9).Concat({"stattrak_cache_2,Field-Tested"}).ToArray())
