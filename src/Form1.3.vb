@@ -81,9 +81,8 @@ Partial Public Class Form1
         If progbarval >= 100 Then
             progbarval = 100
         End If
-        ' This reads the bar's current value, not progbarval. Once the bar shows 99 or more, it
-        ' stays at 100 and the new progbarval is not applied.
-        If ProgressBar2.Value >= 99 Then
+        ' Once progbarval reaches 99 or more, the bar shows 100. Otherwise it shows progbarval.
+        If progbarval >= 99 Then
             ProgressBar2.Value = 100
         Else
             ProgressBar2.Value = 0
