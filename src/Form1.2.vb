@@ -48,7 +48,7 @@ Partial Public Class Form1
         ' The case name, offline price and result travel through shared fields, so callers set the
         ' first two just before this call and read the price straight after, as thecaseprices
         ' does.
-        zzzcasemarketname = WebUtility.HtmlEncode(zzzcasename)
+        zzzcasemarketname = Uri.EscapeDataString(zzzcasename)
         Try
             req = WebRequest.Create(My.Settings.marketaddress + "/market/priceoverview/?currency=1&appid=730&market_hash_name=" + zzzcasemarketname)
             response = req.GetResponse()

@@ -78,7 +78,7 @@ Partial Public Class Form1
     End Sub
 
     Sub getmarketprice()
-        marketname = WebUtility.HtmlEncode(gunname)
+        marketname = Uri.EscapeDataString(gunname)
         Dim objResponse As HttpWebResponse = Nothing
 
         Cursor.Current = Cursors.WaitCursor
