@@ -186,8 +186,9 @@ Public NotInheritable Class tradesheet
         If down = True Then
             ' Dots drawn this way are not kept, so any repaint of PictureBox2 erases the
             ' signature.
-            Dim myGraphics As Graphics = PictureBox2.CreateGraphics()
-            myGraphics.FillEllipse(mybrush, e.X, e.Y, 4, 4)
+            Using myGraphics As Graphics = PictureBox2.CreateGraphics()
+                myGraphics.FillEllipse(mybrush, e.X, e.Y, 4, 4)
+            End Using
         End If
     End Sub
 
