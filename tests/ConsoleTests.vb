@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Job 15: the cheat console.</summary>
+''' <summary>The cheat console.</summary>
 Public Class ConsoleTests
     Private Shared Sub Enter(console As cheatconsole, command As String)
         console.TextBox2.Text = command

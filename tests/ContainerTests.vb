@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Job 8: opening a container, its drop sound, XP and the grade counters.</summary>
+''' <summary>Opening a container, its drop sound, XP and the grade counters.</summary>
 Public Class ContainerTests
     ''' <summary>Each container: its setting, its picture, and its key's setting and picture (none for a package).</summary>
     Private Shared ReadOnly containers As String(,) = {

@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>The main window's timers and controls: jobs 6, 9, 11, 12, 13, 17 and 18.</summary>
+''' <summary>The main window's timers and controls.</summary>
 Public Class MainWindowTests
     <Fact>
     Public Sub SouvenirDropFillsThenClaimDrawsAndRestarts()

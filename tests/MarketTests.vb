@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Threading
 Imports casesimulator
 
-''' <summary>Jobs 3, 4 and 5: the marketplace, market activity and add funds.</summary>
+''' <summary>The marketplace, market activity and add funds.</summary>
 Public Class MarketTests
     Private Shared Sub Buy(market As marketplace, item As String, quantity As String)
         market.ListBox1.SelectedIndex = market.ListBox1.Items.Cast(Of String).ToList().FindIndex(Function(row) row.StartsWith(item & " - "))

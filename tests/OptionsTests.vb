@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Jobs 13 and 16: the options and the achievements screen.</summary>
+''' <summary>The options and the achievements screen.</summary>
 Public Class OptionsTests
     <Fact>
     Public Sub UsernameMuteAndMusicHoldAfterARestart()

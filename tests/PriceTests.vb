@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Job 2: live case prices, fetched on thread1 at start while Dialog1 shows the progress.</summary>
+''' <summary>Live case prices, fetched on thread1 at start while Dialog1 shows the progress.</summary>
 Public Class PriceTests
     Private Shared ReadOnly offline As String(,) = {
         {"priceshadow", "1.00"}, {"pricefalchion", "0.07"}, {"pricechroma2", "0.06"}, {"pricego1", "3.98"},

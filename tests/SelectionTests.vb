@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Job 7: choosing a case and a key on the main window.</summary>
+''' <summary>Choosing a case and a key on the main window.</summary>
 Public Class SelectionTests
     ''' <summary>Starts the game and shows the cases and keys, as a player does before choosing.</summary>
     Private Shared Function Shelf() As Form1

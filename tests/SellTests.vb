@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Threading
 Imports casesimulator
 
-''' <summary>Job 10: selling a gun by clicking its inventory tile.</summary>
+''' <summary>Selling a gun by clicking its inventory tile.</summary>
 Public Class SellTests
     Private Shared Function TwoItems() As Form1
         Settings.inventory.Add("cache_5,Factory New")

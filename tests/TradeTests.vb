@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Job 14: the trade-up contract and its sheet.</summary>
+''' <summary>The trade-up contract and its sheet.</summary>
 Public Class TradeTests
     ''' <summary>Starts the game with these inventory entries and opens the trade contract from Form1.</summary>
     Private Shared Function OpenContract(ParamArray entries() As String) As tradecontract
