@@ -41,10 +41,10 @@ Partial Public Class Form1
     End Sub
 
     Public Sub getcaseprices()
-        Dialog1.Show()
+        BeginInvoke(Sub() Dialog1.Show())
         Dim req As HttpWebRequest = Nothing
         Dim response As HttpWebResponse = Nothing
-        Cursor.Current = Cursors.WaitCursor
+        BeginInvoke(Sub() Cursor.Current = Cursors.WaitCursor)
         ' The case name, offline price and result travel through shared fields, so callers set the
         ' first two just before this call and read the price straight after, as thecaseprices
         ' does.
@@ -75,7 +75,7 @@ Partial Public Class Form1
             ' Runs on every path, so the response is closed and the wait cursor is cleared even
             ' when the request fails.
             If Not response Is Nothing Then response.Close()
-            Cursor.Current = Cursors.Default
+            BeginInvoke(Sub() Cursor.Current = Cursors.Default)
         End Try
     End Sub
 
@@ -90,118 +90,118 @@ Partial Public Class Form1
         priceshadow = zzzcasefinalprice
         ' The dialog's bar rises by one per case, 23 steps in all, so its Maximum must leave room
         ' for every step.
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Falchion Case"
         zzzcaseofflineprice = "0.07"
         getcaseprices()
         pricefalchion = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Chroma 2 Case"
         zzzcaseofflineprice = "0.06"
         getcaseprices()
         pricechroma2 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "CS:GO Weapon Case"
         zzzcaseofflineprice = "3.98"
         getcaseprices()
         pricego1 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "CS:GO Weapon Case 2"
         zzzcaseofflineprice = "0.63"
         getcaseprices()
         pricego2 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "CS:GO Weapon Case 3"
         zzzcaseofflineprice = "0.20"
         getcaseprices()
         pricego3 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "eSports 2013 Case"
         zzzcaseofflineprice = "4.69"
         getcaseprices()
         priceesports1 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "eSports 2013 Winter Case"
         zzzcaseofflineprice = "0.13"
         getcaseprices()
         priceesports2 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "eSports 2014 Summer Case"
         zzzcaseofflineprice = "0.11"
         getcaseprices()
         priceesports3 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Huntsman Weapon Case"
         zzzcaseofflineprice = "0.49"
         getcaseprices()
         pricehuntsman = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Operation Bravo Case"
         zzzcaseofflineprice = "6.17"
         getcaseprices()
         pricebravo = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Operation Breakout Weapon Case"
         zzzcaseofflineprice = "0.03"
         getcaseprices()
         pricebreakout = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Operation Phoenix Weapon Case"
         zzzcaseofflineprice = "0.04"
         getcaseprices()
         pricephoenix = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Operation Vanguard Weapon Case"
         zzzcaseofflineprice = "0.12"
         getcaseprices()
         pricevanguard = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Winter Offensive Weapon Case"
         zzzcaseofflineprice = "0.85"
         getcaseprices()
         pricewinter = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "Chroma Case"
         zzzcaseofflineprice = "0.03"
         getcaseprices()
         pricechroma = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Cache Souvenir Package"
         zzzcaseofflineprice = "5.60"
         getcaseprices()
         pricepackage1 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Cobblestone Souvenir Package"
         zzzcaseofflineprice = "26.19"
         getcaseprices()
         pricepackage2 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Dust II Souvenir Package"
         zzzcaseofflineprice = "2.30"
         getcaseprices()
         pricepackage3 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Inferno Souvenir Package"
         zzzcaseofflineprice = "2.20"
         getcaseprices()
         pricepackage4 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Mirage Souvenir Package"
         zzzcaseofflineprice = "2.30"
         getcaseprices()
         pricepackage5 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Overpass Souvenir Package"
         zzzcaseofflineprice = "9.68"
         getcaseprices()
         pricepackage6 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
         zzzcasename = "ESL One Cologne 2015 Train Souvenir Package"
         zzzcaseofflineprice = "2.61"
         getcaseprices()
         pricepackage7 = zzzcasefinalprice
-        Dialog1.ProgressBar1.Value += 1
-        Dialog1.Close()
+        BeginInvoke(Sub() Dialog1.ProgressBar1.Value += 1)
+        BeginInvoke(Sub() Dialog1.Close())
     End Sub
 
     ''' <summary>
@@ -301,8 +301,10 @@ Partial Public Class Form1
         End If
 
         ' Prices load on a separate thread while the rest of this method runs, so the price fields
-        ' can still be Nothing after the form appears.
+        ' can still be Nothing after the form appears. The thread hands Dialog1 and the cursor to
+        ' this form's thread with BeginInvoke, and it ends with the program.
         thread1 = New System.Threading.Thread(AddressOf thecaseprices)
+        thread1.IsBackground = True
         thread1.Start()
 
         avatar.SizeMode = PictureBoxSizeMode.StretchImage

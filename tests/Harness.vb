@@ -98,11 +98,12 @@ Friend Module Harness
         Return New Market(file, port)
     End Function
 
-    ''' <summary>Starts the main window as the program does and waits until its prices are in and Dialog1 is gone.</summary>
+    ''' <summary>Starts the main window as the program does and waits until its prices are in and its Dialog1 is closed.</summary>
     Public Function Start() As Form1
         Dim main As Form1 = Forms.Form1
+        Dim dialog As Dialog1 = Forms.Dialog1
         main.Show()
-        Pump(Function() main.pricepackage7 IsNot Nothing AndAlso Not Application.OpenForms.OfType(Of Dialog1).Any())
+        Pump(Function() main.pricepackage7 IsNot Nothing AndAlso dialog.IsDisposed)
         Return main
     End Function
 

@@ -1,6 +1,6 @@
 Imports casesimulator
 
-''' <summary>Live case prices, fetched on thread1 at start while Dialog1 shows the progress.</summary>
+''' <summary>Live case prices, fetched on thread1 at start while the main window's own Dialog1 shows the progress.</summary>
 Public Class PriceTests
     Private Shared ReadOnly offline As String(,) = {
         {"priceshadow", "1.00"}, {"pricefalchion", "0.07"}, {"pricechroma2", "0.06"}, {"pricego1", "3.98"},
@@ -29,7 +29,9 @@ Public Class PriceTests
     <Fact>
     Public Sub WithNoMarketEveryContainerKeepsItsOfflinePrice()
         Game(Sub()
+                 Dim dialog = Forms.Dialog1
                  Dim main = Start()
+                 Assert.Equal(23, dialog.ProgressBar1.Value)
                  For i = 0 To offline.GetUpperBound(0)
                      Assert.Equal(offline(i, 1), CallByName(main, offline(i, 0), CallType.Get))
                  Next
