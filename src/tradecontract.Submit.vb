@@ -253,7 +253,7 @@ Partial Public NotInheritable Class tradecontract
             ElseIf My.Settings.industrial_contract = True Then
                 randomitem = ctdrnd.Next(13, 15)
             ElseIf My.Settings.milspec_contract = True Then
-                randomitem = ctdrnd.Next(13, 15)
+                randomitem = ctdrnd.Next(15, 15)
             End If
         ElseIf chancecasename = "stattrak_overpass_" Then
             If My.Settings.consumer_contract = True Then

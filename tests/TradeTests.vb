@@ -108,4 +108,18 @@ Public Class TradeTests
                  Assert.Equal(xp + 60, Forms.Form1.xp)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub StatTrakTrainMilSpecContractGivesItsRestrictedItem()
+        Game(Sub()
+                 Dim contract = OpenContract(Enumerable.Repeat("stattrak_train_13,Field-Tested", 10).ToArray())
+                 For item = 1 To 10
+                     Choose(contract, "stattrak_train_13")
+                 Next
+                 Assert.True(contract.restricted.Checked)
+                 Raise(contract.Timer1, "OnTick")
+                 contract.Button19.PerformClick()
+                 Assert.StartsWith("stattrak_train_15,", Settings.tradecontractloot)
+             End Sub)
+    End Sub
 End Class
